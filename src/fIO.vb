@@ -1,6 +1,6 @@
 Imports System.IO
 
-Public Class fIO
+Partial Public Class fIO
 
     'vars
     Public publicOut As String() = New String() {}
