@@ -3,13 +3,14 @@
 # under Mono. Then "bash run.sh test" runs every test, and "bash run.sh" starts the program in run/.
 set -e
 cd "$(dirname "$0")"
-dotnet build -nologo -v q stubs/freelancer
+for stub in flcodec freelancer; do dotnet build -nologo -v q "stubs/$stub"; done
 launcher() {
     mkdir -p "$(dirname "$1")"
     printf '#!/bin/sh\nexec mono "%s" "$@"\n' "$PWD/stubs/$2/bin/Debug/net48/$2.exe" > "$1"
     chmod +x "$1"
 }
 launcher "/Program Files/Microsoft Games/Freelancer/EXE/freelancer.exe" freelancer
+launcher /greenDuckEXE/flcodec.exe flcodec
 if [ "$1" = test ]; then
     dotnet build -nologo -v q tests
     exec xvfb-run -a mono ~/.nuget/packages/xunit.runner.console/2.9.3/tools/net48/xunit.console.exe tests/bin/Debug/net48/tests.dll

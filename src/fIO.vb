@@ -36,10 +36,10 @@ Partial Public Class fIO
         'convert to directories
         For i As Integer = 0 To dirs.Length - 1
             currFile = dirs(i)
-            Dim dirparts As String() = currFile.Split("\")
+            Dim dirparts As String() = currFile.Split(Path.DirectorySeparatorChar)
             ' Output folders take the subfolder's last segment: ...\MultiPlayer\ABC becomes
             ' outdir\ABC.
-            Dim newDir As String = outdir + "\" + dirparts(dirparts.Length - 1)
+            Dim newDir As String = outdir + Path.DirectorySeparatorChar + dirparts(dirparts.Length - 1)
             Try
                 ' MkDir throws when the folder already exists; the catch lets a rerun reuse it.
                 MkDir(newDir)
@@ -70,12 +70,12 @@ Partial Public Class fIO
         'create correct path name
         For i = 0 To tot1.Length - 2
 
-            Dim tempstr1() As String = tot1(i).Split("\")
+            Dim tempstr1() As String = tot1(i).Split(Path.DirectorySeparatorChar)
 
             ' Keeps folder and file name, e.g. ...\ABC\x.fl gives ABC\x.fl.
-            Dim tempstr As String = tempstr1(tempstr1.Length - 2) + "\" + tempstr1(tempstr1.Length - 1)
+            Dim tempstr As String = tempstr1(tempstr1.Length - 2) + Path.DirectorySeparatorChar + tempstr1(tempstr1.Length - 1)
 
-            out(i) = outdir + "\" + tempstr
+            out(i) = outdir + Path.DirectorySeparatorChar + tempstr
 
         Next
 

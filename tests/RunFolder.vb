@@ -14,6 +14,21 @@ Public MustInherit Class RunFolder
         Directory.SetCurrentDirectory(folder)
     End Sub
 
+    ''' <summary>Runs the installed codec stand-in: mode is "-e" or "-d".</summary>
+    Protected Shared Sub Codec(ByVal mode As String, ByVal inFile As String, ByVal outFile As String)
+        Process.Start("/greenDuckEXE/flcodec.exe", mode & " """ & inFile & """ """ & outFile & """").WaitForExit()
+    End Sub
+
+    ''' <summary>Waits for a file that a codec run started by the program writes.</summary>
+    Protected Shared Function WaitFor(ByVal file As String) As String
+        For tries = 1 To 100
+            If System.IO.File.Exists(file) Then Exit For
+            Threading.Thread.Sleep(100)
+        Next
+        Threading.Thread.Sleep(200)
+        Return System.IO.File.ReadAllText(file)
+    End Function
+
     Public Sub Dispose() Implements IDisposable.Dispose
         Directory.SetCurrentDirectory(startFolder)
     End Sub
