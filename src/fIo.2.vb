@@ -9,13 +9,13 @@ Partial Public Class fIo
         Try
             MessageBox.Show("Backup will now begin, remember that this program will be nonresponsive until it completes.", "fIO.backupServerFiles()", MessageBoxButtons.OK, MessageBoxIcon.Information)
             If backupData = True Then
-                If Not Directory.Exists(output & "\databackup") Then MkDir(output & "\databackup")
-                My.Computer.FileSystem.CopyDirectory(datadir, output & "\databackup", True)
+                If Not Directory.Exists(output & Path.DirectorySeparatorChar & "databackup") Then MkDir(output & Path.DirectorySeparatorChar & "databackup")
+                My.Computer.FileSystem.CopyDirectory(datadir, output & Path.DirectorySeparatorChar & "databackup", True)
             End If
 
             If backupSaves = True Then
-                If Not Directory.Exists(output & "\savebackup") Then MkDir(output & "\savebackup")
-                My.Computer.FileSystem.CopyDirectory(playerdir, output & "\savebackup", True)
+                If Not Directory.Exists(output & Path.DirectorySeparatorChar & "savebackup") Then MkDir(output & Path.DirectorySeparatorChar & "savebackup")
+                My.Computer.FileSystem.CopyDirectory(playerdir, output & Path.DirectorySeparatorChar & "savebackup", True)
             End If
             MessageBox.Show("Backup Complete", "fIO.backupServerFiles()", MessageBoxButtons.OK, MessageBoxIcon.Information)
 
@@ -30,12 +30,12 @@ Partial Public Class fIo
             If backupData = True Then
                 ' Creating the folder first means a missing backup restores nothing instead of
                 ' failing the copy.
-                If Not Directory.Exists(output & "\databackup") Then MkDir(output & "\databackup")
-                My.Computer.FileSystem.CopyDirectory(output & "\databackup", datadir, True)
+                If Not Directory.Exists(output & Path.DirectorySeparatorChar & "databackup") Then MkDir(output & Path.DirectorySeparatorChar & "databackup")
+                My.Computer.FileSystem.CopyDirectory(output & Path.DirectorySeparatorChar & "databackup", datadir, True)
             End If
             If backupSaves = True Then
-                If Not Directory.Exists(output & "\savebackup") Then MkDir(output & "\savebackup")
-                My.Computer.FileSystem.CopyDirectory(output & "\savebackup", playerdir, True)
+                If Not Directory.Exists(output & Path.DirectorySeparatorChar & "savebackup") Then MkDir(output & Path.DirectorySeparatorChar & "savebackup")
+                My.Computer.FileSystem.CopyDirectory(output & Path.DirectorySeparatorChar & "savebackup", playerdir, True)
 
             End If
             MessageBox.Show("Restore Complete", "fIO.backupServerFiles()", MessageBoxButtons.OK, MessageBoxIcon.Information)
