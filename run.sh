@@ -16,7 +16,8 @@ if [ "$1" = test ]; then
     exec xvfb-run -a mono ~/.nuget/packages/xunit.runner.console/2.9.3/tools/net48/xunit.console.exe tests/bin/Debug/net48/tests.dll
 fi
 dotnet build -nologo -v q src
-mkdir -p "run/C:\Users\belnovan\Documents\My Games\Freelancer\Accts\MultiPlayer"
+mkdir -p "run/C:\Users\belnovan\Documents\My Games\Freelancer\Accts\MultiPlayer" 'run/C:\greenDuckEXE'
+cp src/bin/Debug/net48/template.txt 'run/C:\greenDuckEXE/template.txt'
 cd run
 if [ -z "$DISPLAY" ]; then exec xvfb-run -a mono ../src/bin/Debug/net48/our.exe; fi
 exec mono ../src/bin/Debug/net48/our.exe

@@ -296,8 +296,8 @@ Public Class serverWatch
         tempData = Replace(tempData, "base = BW01_01_Base", oldPlayerLocationBase)
         My.Computer.FileSystem.WriteAllText(outputPath & "\issue.txt", tempData, False)
 
-        ' Paths are not quoted, so outputPath must stay free of spaces.
-        strCmd = " -e " & outputPath & "\issue.txt " & outputPath & "\tocopy.fl"
+        ' The paths are quoted, as in decodeSaveFiles, so that their backslashes and spaces reach flcodec.
+        strCmd = " -e """ & outputPath & "\issue.txt"" """ & outputPath & "\tocopy.fl"""
 
         'do the rest here
         Dim Proc As Process = New Process()
