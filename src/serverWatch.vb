@@ -45,13 +45,13 @@ Public Class serverWatch
 
         Dim text = ""
 
-        ' One Try covers the whole loop, so an exception in any file, such as reading past the
-        ' array when a marker is missing, skips all later files.
+        ' Each file has its own Try, so an exception in one file, such as reading past the
+        ' array when a marker is missing, skips only that file.
+        For i = 0 To fIO.publicOut.Length - 1
         Try
 
             'begin reading save files
 
-            For i = 0 To fIO.publicOut.Length - 1
 
                 text += fIO.publicOut(i)
 
@@ -151,9 +151,8 @@ Public Class serverWatch
                             k = k + 1
                             If contentArray(k) = "=" And contentArray(k + 1) = " " Then
                                 k = k + 1
-                                ' Each character is tested only after it is appended, so the
-                                ' ending 'n' stays in moneyString: "= 75n" gives "75n".
-                                Do Until contentArray(k) = "n"
+                                ' Stops before the line break, so "= 75" and the next line give "75".
+                                Do Until contentArray(k + 1) = vbCr Or contentArray(k + 1) = vbLf
                                     k = k + 1
                                     moneyString = moneyString + contentArray(k)
                                 Loop
@@ -257,8 +256,6 @@ Public Class serverWatch
 
                 End If
 
-            Next
-
         Catch ex As Exception
             Console.WriteLine(ex.StackTrace.ToString)
         End Try
@@ -271,6 +268,7 @@ Public Class serverWatch
         oldPlayerLocationSys = ""
         oldPlayerName = ""
 
+        Next
     End Sub
 
 
@@ -307,6 +305,7 @@ Public Class serverWatch
         Proc.Start()
         ' Waiting ensures tocopy.fl is fully written before it is copied.
         Proc.WaitForExit()
+        Proc.Dispose()
 
         'copy that file to the player
         My.Computer.FileSystem.CopyFile(outputPath & "\tocopy.fl", fIO.publicIn(index), True)

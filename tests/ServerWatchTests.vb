@@ -22,7 +22,7 @@ Public Class ServerWatchTests
 
         Codec("-d", serverFile1, "rebuilt.txt")
         Dim rebuilt = File.ReadAllText("rebuilt.txt")
-        For Each kept In {"description = 0041", "name = 0041", "money = 500", "system = Li01", "base = Li01_01_Base", "cargo = 2695487054"}
+        For Each kept In {"description = 0041", "name = 0041", "money = 500" & vbLf & "num_kills = 0", "system = Li01", "base = Li01_01_Base", "cargo = 2695487054"}
             Assert.Contains(kept, rebuilt)
         Next
         Assert.DoesNotContain("BW01", rebuilt)
