@@ -94,6 +94,7 @@ Partial Public Class fIO
             pr1.StartInfo.WindowStyle = ProcessWindowStyle.Hidden
             ' Start does not wait, so decoders may run concurrently.
             pr1.Start()
+            pr1.Dispose()
 
 
             'append '.txt' to fl files
