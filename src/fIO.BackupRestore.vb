@@ -1,7 +1,7 @@
 Imports System.IO
 Imports Scripting
 
-Partial Public Class fIo
+Partial Public Class fIO
     ''' <summary>
     ''' On any error the method shows it in place of the completion message.
     ''' </summary>
