@@ -1,5 +1,4 @@
 Imports System.IO
-Imports Scripting
 
 Partial Public Class fIO
     ''' <summary>

@@ -56,9 +56,6 @@ Partial Public Class fIO
                 tot = tot + topIndexArray(t) + "~"
             Next
 
-            Dim dirFileSystem As Scripting.FileSystemObject = New Scripting.FileSystemObject
-
-
         Next
 
         'separate total array
