@@ -10,33 +10,19 @@ Partial Public Class fIO
 
 
     'methods
-    Public Sub decodeSaveFiles(ByVal indira As String, ByVal outdira As String)
-        indir = indira
-        outdir = outdira
-
-        Try
-
-        Catch ex As Exception
-
-        End Try
+    Public Sub decodeSaveFiles(ByVal inputDir As String, ByVal outputDir As String)
+        indir = inputDir
+        outdir = outputDir
 
         'make a file index
-        Dim tot As String = ""
-        Dim indexInt As Integer = 0
-        Dim currFile As String = "temp"
-        Dim skipFile As Boolean = False
+        Dim fileList As String = ""
         ' Only subfolders are scanned; files directly in indir are never decoded.
         Dim dirs As String() = Directory.GetDirectories(indir)
-        Dim dirsCombo(dirs.Length) As String
-        For Each currFile In dirs
-            indexInt = indexInt + 1
-            dirsCombo(indexInt) = currFile
-        Next
 
         'convert to directories
         For i As Integer = 0 To dirs.Length - 1
-            currFile = dirs(i)
-            Dim dirparts As String() = currFile.Split(Path.DirectorySeparatorChar)
+            Dim playerDir As String = dirs(i)
+            Dim dirparts As String() = playerDir.Split(Path.DirectorySeparatorChar)
             ' Output folders take the subfolder's last segment: ...\MultiPlayer\ABC becomes
             ' outdir\ABC.
             Dim newDir As String = outdir + Path.DirectorySeparatorChar + dirparts(dirparts.Length - 1)
@@ -47,47 +33,47 @@ Partial Public Class fIO
 
             End Try
 
-            Dim topIndex As String = ""
+            ' Listing newDir first fails here when it could not be made.
             Dim topIndexArray As String() = Directory.GetFiles(newDir)
-            topIndexArray = Directory.GetFiles(currFile)
+            topIndexArray = Directory.GetFiles(playerDir)
             For t As Integer = 0 To topIndexArray.Length - 1
                 ' Every path ends with "~", so splitting leaves one trailing empty entry that
                 ' later loops skip.
-                tot = tot + topIndexArray(t) + "~"
+                fileList = fileList + topIndexArray(t) + "~"
             Next
 
         Next
 
-        'separate total array
-        Dim tot1() As String = tot.Split("~")
-        ' out is the same array as tot1, so renaming overwrites tot1; tot is split again before
-        ' decoding.
-        Dim out() As String = tot1
+        'separate the file list
+        Dim inFiles() As String = fileList.Split("~")
+        ' out is the same array as inFiles, so renaming overwrites inFiles; fileList is split again
+        ' before decoding.
+        Dim out() As String = inFiles
 
         'create correct path name
-        For i = 0 To tot1.Length - 2
+        For i = 0 To inFiles.Length - 2
 
-            Dim tempstr1() As String = tot1(i).Split(Path.DirectorySeparatorChar)
+            Dim pathParts() As String = inFiles(i).Split(Path.DirectorySeparatorChar)
 
             ' Keeps folder and file name, e.g. ...\ABC\x.fl gives ABC\x.fl.
-            Dim tempstr As String = tempstr1(tempstr1.Length - 2) + Path.DirectorySeparatorChar + tempstr1(tempstr1.Length - 1)
+            Dim playerFile As String = pathParts(pathParts.Length - 2) + Path.DirectorySeparatorChar + pathParts(pathParts.Length - 1)
 
-            out(i) = outdir + Path.DirectorySeparatorChar + tempstr
+            out(i) = outdir + Path.DirectorySeparatorChar + playerFile
 
         Next
 
         'decompile
-        Dim progg As String = "C:\greenDuckEXE\flcodec.exe"
+        Dim codecPath As String = "C:\greenDuckEXE\flcodec.exe"
         For i = 0 To out.Length - 2
-            'contrsuct arg string
-            tot1 = tot.Split("~")
+            'construct arg string
+            inFiles = fileList.Split("~")
 
-            Dim args = " -d """ + tot1(i) + """ """ + out(i) + ".txt"""
+            Dim args = " -d """ + inFiles(i) + """ """ + out(i) + ".txt"""
 
             'start process
             Dim pr1 As New Process
             pr1.StartInfo.Arguments = args
-            pr1.StartInfo.FileName = progg
+            pr1.StartInfo.FileName = codecPath
             pr1.StartInfo.WindowStyle = ProcessWindowStyle.Hidden
             ' Start does not wait, so decoders may run concurrently.
             pr1.Start()
@@ -104,10 +90,8 @@ Partial Public Class fIO
         Next
 
 
-        'debug hook
-
         publicOut = out
-        publicIn = tot1
+        publicIn = inFiles
 
     End Sub
 
