@@ -38,22 +38,16 @@ Public Class serverWatch
     'Copies from server to fIO.publicIn and decodes to fIO.publicOut
     Public Sub updateServerRealTimeMode()
 
-        Dim acted = True
-
         'decode latest files to temp
         fIO.decodeSaveFiles(indir, outdir)
-
-        Dim text = ""
 
         ' Each file has its own Try, so an exception in one file, such as reading past the
         ' array when a marker is missing, skips only that file.
         For i = 0 To fIO.publicOut.Length - 1
-        Try
+            Try
 
-            'begin reading save files
+                'begin reading save files
 
-
-                text += fIO.publicOut(i)
 
                 If fIO.publicOut(i).Contains(".fl.txt") Then
 
@@ -74,17 +68,8 @@ Public Class serverWatch
                         'split content into a char array
                         Dim contentArray = content.ToCharArray()
 
-                        'parse the data in contentArray to GET the season sove system VERSION system LOCATION system NAME
-
-                        Dim seasonSaveSystem = ""
-
-                        For j = 0 To 22
-                            seasonSaveSystem = seasonSaveSystem + contentArray(j)
-                        Next
-
                         'get description
                         Dim k = 22
-                        seasonSaveSystem = seasonSaveSystem + "~"
                         Dim found = False
                         ' Collects from index 23 up to the first 't', which is left out.
                         Do Until found = True
@@ -160,11 +145,6 @@ Public Class serverWatch
                             End If
                         Loop
 
-                        Dim moneyString2 = ""
-                        For j = 0 To moneyString.Length - 1
-                            moneyString2 = moneyString2 + moneyString.ToCharArray()(j)
-                        Next
-
 
                         oldPlayerCredits = "money = " & moneyString
                         found = False
@@ -237,11 +217,8 @@ Public Class serverWatch
                         My.Computer.FileSystem.WriteAllText("C:\deathLog.txt", "ACTION TAKEN ON " & fIO.publicOut(i) & " " & oldPlayerLocationSys & oldPlayerLocationBase & vbNewLine, True)
 
                     Else
-                        ' acted is always True, so every file with the permit is counted here.
-                        If playerHasTheCommodity = acted Then
-                            Me.notActedUpon = Me.notActedUpon + 1
-                            My.Computer.FileSystem.WriteAllText("C:\deathLog.txt", "No issues with " & fIO.publicOut(i) & vbNewLine, True)
-                        End If
+                        Me.notActedUpon = Me.notActedUpon + 1
+                        My.Computer.FileSystem.WriteAllText("C:\deathLog.txt", "No issues with " & fIO.publicOut(i) & vbNewLine, True)
                     End If
 
                     'clean up after yourself
@@ -256,17 +233,17 @@ Public Class serverWatch
 
                 End If
 
-        Catch ex As Exception
-            Console.WriteLine(ex.StackTrace.ToString)
-        End Try
+            Catch ex As Exception
+                Console.WriteLine(ex.StackTrace.ToString)
+            End Try
 
-        'cleanup
-        oldPlayerDescription = ""
-        ' Also reset after an exception, which can leave partly parsed values.
-        oldPlayerCredits = ""
-        oldPlayerLocationBase = ""
-        oldPlayerLocationSys = ""
-        oldPlayerName = ""
+            'cleanup
+            oldPlayerDescription = ""
+            ' Also reset after an exception, which can leave partly parsed values.
+            oldPlayerCredits = ""
+            oldPlayerLocationBase = ""
+            oldPlayerLocationSys = ""
+            oldPlayerName = ""
 
         Next
     End Sub
@@ -276,11 +253,11 @@ Public Class serverWatch
     ''' Rebuilds this profile from template.txt with the fields just parsed, encodes it and copies
     ''' it over publicIn(index).
     ''' </summary>
-    Public Sub dealWithPlayerNotHavingPermit(ByVal cmdList As String(), ByVal index As Integer)
+    Public Sub dealWithPlayerNotHavingPermit(ByVal decodedFiles As String(), ByVal index As Integer)
 
         Dim outputPath = "C:\greenDuckEXE"
         Dim pEXEPath = "C:\greenDuckEXE\flcodec.exe"
-        Dim strConsoleOutput, strCmd As String
+        Dim strCmd As String
 
         'write non-write protected file
         Dim tempData = ""
