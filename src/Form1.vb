@@ -68,7 +68,7 @@ Public Class Form1
 
     End Sub
 
-    Private Sub TextBox1_TextChanged(sender As Object, e As EventArgs) Handles logBox.TextChanged
+    Private Sub logBox_TextChanged(sender As Object, e As EventArgs) Handles logBox.TextChanged
 
     End Sub
 
